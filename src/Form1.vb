@@ -97,6 +97,7 @@ Public Class Form1
             Dim Form2 As New Form2
             Me.Hide()
             Form2.ShowDialog()
+            Form2.Dispose()
             ' This runs after Form2 closes, and closing the startup form ends Application.Run, so
             ' the program exits.
             Me.Close()

@@ -12,6 +12,7 @@ Public Class Form2
         Dim workoutForm As New Form5
         Me.Hide()
         workoutForm.ShowDialog()
+        workoutForm.Dispose()
         Me.Close()
     End Sub
 
@@ -19,6 +20,7 @@ Public Class Form2
         Dim progressForm As New Form6
         Me.Hide()
         progressForm.ShowDialog()
+        progressForm.Dispose()
         Me.Close()
     End Sub
 
@@ -26,6 +28,7 @@ Public Class Form2
         Dim conditionForm As New Form3
         Me.Hide()
         conditionForm.ShowDialog()
+        conditionForm.Dispose()
         Me.Close()
     End Sub
 
@@ -33,6 +36,7 @@ Public Class Form2
         Dim settingsForm As New Form8
         Me.Hide()
         settingsForm.ShowDialog()
+        settingsForm.Dispose()
         Me.Close()
     End Sub
 

@@ -12,6 +12,7 @@ Public Class Form3
         Dim homeForm As New Form2
         Me.Hide()
         homeForm.ShowDialog()
+        homeForm.Dispose()
         Me.Close()
     End Sub
 
@@ -19,6 +20,7 @@ Public Class Form3
         Dim workoutForm As New Form5
         Me.Hide()
         workoutForm.ShowDialog()
+        workoutForm.Dispose()
         Me.Close()
     End Sub
 
@@ -26,6 +28,7 @@ Public Class Form3
         Dim progressForm As New Form6
         Me.Hide()
         progressForm.ShowDialog()
+        progressForm.Dispose()
         Me.Close()
     End Sub
 

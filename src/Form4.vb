@@ -17,6 +17,7 @@ Public Class Form4
         Dim homeForm As New Form2
         Me.Hide()
         homeForm.ShowDialog()
+        homeForm.Dispose()
         Me.Close()
     End Sub
 
@@ -24,6 +25,7 @@ Public Class Form4
         Dim workoutForm As New Form5
         Me.Hide()
         workoutForm.ShowDialog()
+        workoutForm.Dispose()
         Me.Close()
     End Sub
 
@@ -31,6 +33,7 @@ Public Class Form4
         Dim progressForm As New Form6
         Me.Hide()
         progressForm.ShowDialog()
+        progressForm.Dispose()
         Me.Close()
     End Sub
 
@@ -38,6 +41,7 @@ Public Class Form4
         Dim conditionForm As New Form3
         Me.Hide()
         conditionForm.ShowDialog()
+        conditionForm.Dispose()
         Me.Close()
     End Sub
 

@@ -16,6 +16,7 @@ Public Class Form5
 
         Me.Hide()
         homeForm.ShowDialog()
+        homeForm.Dispose()
         Me.Close()
     End Sub
 
@@ -24,6 +25,7 @@ Public Class Form5
 
         Me.Hide()
         progressForm.ShowDialog()
+        progressForm.Dispose()
         Me.Close()
     End Sub
 
@@ -32,6 +34,7 @@ Public Class Form5
 
         Me.Hide()
         conditionForm.ShowDialog()
+        conditionForm.Dispose()
         Me.Close()
     End Sub
 
@@ -47,6 +50,7 @@ Public Class Form5
             ' after the user leaves that screen.
             Me.Hide()
             workoutForm.ShowDialog()
+            workoutForm.Dispose()
             Me.Close()
         Else
             MessageBox.Show("Please select a WorkOut")

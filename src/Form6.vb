@@ -21,18 +21,21 @@ Partial Public Class Form6
         Me.Hide()
         ' ShowDialog blocks until the next form closes, and only then is this hidden form closed.
         myForm.ShowDialog()
+        myForm.Dispose()
         Me.Close()
     End Sub
     Private Sub B_WorkOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_WorkOut.Click
         Dim myForm As New Form5
         Me.Hide()
         myForm.ShowDialog()
+        myForm.Dispose()
         Me.Close()
     End Sub ' Navigate Back to WorkOut Form
     Private Sub B_Condition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Condition.Click
         Dim myForm As New Form3
         Me.Hide()
         myForm.ShowDialog()
+        myForm.Dispose()
         Me.Close()
     End Sub ' Redirects to Condition Form
 

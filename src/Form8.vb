@@ -17,6 +17,7 @@ Partial Public Class Form8
         Dim FM8 As New LanguageSelection
         Me.Hide()
         FM8.ShowDialog()
+        FM8.Dispose()
         Me.Show()
 
     End Sub
@@ -28,6 +29,7 @@ Partial Public Class Form8
         Dim FM9 As New ComConfig
         Me.Hide()
         FM9.ShowDialog()
+        FM9.Dispose()
         Me.Show()
     End Sub
 
@@ -44,6 +46,7 @@ Partial Public Class Form8
         Dim FM5 As New Form5
         Me.Hide()
         FM5.ShowDialog()
+        FM5.Dispose()
         Me.Close()
     End Sub
 
@@ -51,6 +54,7 @@ Partial Public Class Form8
         Dim FM2 As New Form2
         Me.Hide()
         FM2.ShowDialog()
+        FM2.Dispose()
         Me.Close()
     End Sub
 
@@ -63,6 +67,7 @@ Partial Public Class Form8
         Dim FM6 As New Form6
         Me.Hide()
         FM6.ShowDialog()
+        FM6.Dispose()
         Me.Close()
 
     End Sub
@@ -71,6 +76,7 @@ Partial Public Class Form8
         Dim FM3 As New Form3
         Me.Hide()
         FM3.ShowDialog()
+        FM3.Dispose()
         Me.Close()
 
     End Sub
@@ -86,6 +92,7 @@ Partial Public Class Form8
         Dim FM2 As New Form2
         Me.Hide()
         FM2.ShowDialog()
+        FM2.Dispose()
         Me.Close()
 
     End Sub

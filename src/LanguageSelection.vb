@@ -63,6 +63,7 @@ Public Class LanguageSelection
         ' order.
         Me.Hide()
         AF.ShowDialog()
+        AF.Dispose()
         Me.Close()
     End Sub
 
@@ -74,6 +75,7 @@ Public Class LanguageSelection
         Dim AF As New Form2
         Me.Hide()
         AF.ShowDialog()
+        AF.Dispose()
         Me.Close()
     End Sub
 
@@ -81,6 +83,7 @@ Public Class LanguageSelection
         Dim AF As New Form6
         Me.Hide()
         AF.ShowDialog()
+        AF.Dispose()
         Me.Close()
     End Sub
 
@@ -88,17 +91,19 @@ Public Class LanguageSelection
         Dim AF As New Form3
         Me.Hide()
         AF.ShowDialog()
+        AF.Dispose()
         Me.Close()
     End Sub
 
     Private Sub B_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Help.Click
-        MessageBox.Show("The language may be set to Chinese, Engish, French, and Korean.", "Help: Language Selection Screen", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        MessageBox.Show("The language may be set to Chinese, Engish, French, and Korean.", "Help: Language Selection Screen", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     End Sub
 
     Private Sub B_Enter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Enter.Click
         Dim AF As New Form8
         Me.Hide()
         AF.ShowDialog()
+        AF.Dispose()
         Me.Close()
     End Sub
 End Class
