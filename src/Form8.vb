@@ -14,10 +14,10 @@ Partial Public Class Form8
     ''' closes, and then this screen is shown again.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim FM8 As New LanguageSelection
+        Dim languageForm As New LanguageSelection
         Me.Hide()
-        FM8.ShowDialog()
-        FM8.Dispose()
+        languageForm.ShowDialog()
+        languageForm.Dispose()
         Me.Show()
 
     End Sub
@@ -26,10 +26,10 @@ Partial Public Class Form8
     ''' Same hide, wait and show pattern as the language dialog.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim FM9 As New ComConfig
+        Dim comConfigForm As New ComConfig
         Me.Hide()
-        FM9.ShowDialog()
-        FM9.Dispose()
+        comConfigForm.ShowDialog()
+        comConfigForm.Dispose()
         Me.Show()
     End Sub
 

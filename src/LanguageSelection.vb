@@ -57,13 +57,13 @@ Public Class LanguageSelection
     End Sub
 
     Private Sub B_WorkOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_WorkOut.Click
-        Dim AF As New Form5
+        Dim workoutForm As New Form5
         ' ShowDialog blocks until Form5 closes, so this form stays hidden in the meantime and
         ' closes only after the user returns from it. The other navigation buttons follow the same
         ' order.
         Me.Hide()
-        AF.ShowDialog()
-        AF.Dispose()
+        workoutForm.ShowDialog()
+        workoutForm.Dispose()
         Me.Close()
     End Sub
 
@@ -72,26 +72,26 @@ Public Class LanguageSelection
     End Sub
 
     Private Sub B_Home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Home.Click
-        Dim AF As New Form2
+        Dim homeForm As New Form2
         Me.Hide()
-        AF.ShowDialog()
-        AF.Dispose()
+        homeForm.ShowDialog()
+        homeForm.Dispose()
         Me.Close()
     End Sub
 
     Private Sub B_Progress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Progress.Click
-        Dim AF As New Form6
+        Dim progressForm As New Form6
         Me.Hide()
-        AF.ShowDialog()
-        AF.Dispose()
+        progressForm.ShowDialog()
+        progressForm.Dispose()
         Me.Close()
     End Sub
 
     Private Sub B_Condition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Condition.Click
-        Dim AF As New Form3
+        Dim conditionForm As New Form3
         Me.Hide()
-        AF.ShowDialog()
-        AF.Dispose()
+        conditionForm.ShowDialog()
+        conditionForm.Dispose()
         Me.Close()
     End Sub
 
@@ -100,10 +100,10 @@ Public Class LanguageSelection
     End Sub
 
     Private Sub B_Enter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Enter.Click
-        Dim AF As New Form8
+        Dim settingsForm As New Form8
         Me.Hide()
-        AF.ShowDialog()
-        AF.Dispose()
+        settingsForm.ShowDialog()
+        settingsForm.Dispose()
         Me.Close()
     End Sub
 End Class
