@@ -1,5 +1,4 @@
 Public Class Form5
-    Dim Form3 As New Form3
 
     Public Sub New()
         MyBase.New()
